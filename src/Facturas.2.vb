@@ -4,77 +4,49 @@ Partial Public Class Facturas
     Inherits System.Windows.Forms.Form
 
 #Region "CONEXION CON BASE DE DATOS"
+    Public Sub New()
+        InitializeComponent()
+        conexopc = New OleDbConnection("Provider=Microsoft.JET.OLEDB.4.0;Data Source=\\Servidor\Ralnenex.Net\Bases\Opcion.mdb;Jet OLEDB:Database Password=<password>")
+    End Sub
 
 #End Region
 
 
 #Region "ACTUALIZAR DOLARES"
     Public Function ActualizarDolares()
-        Try
-            conexopc.Open()
-            ''''''/////ACTUALIZAR/////
-            Dim str As String
-            ' The statement has no WHERE clause, so every row of dolar receives the three rates.
-            str = "UPDATE dolar SET dolaroficial = @dolaroficial ,dolarblue = @dolarblue ,dolarmayorista = @dolarmayorista"
-
-            Dim cmd As OleDbCommand = New OleDbCommand(str, conexopc)
-            With cmd
-                ' OleDb binds parameters by position, not by name, so these must stay in the
-                ' placeholders' order.
-                .Parameters.AddWithValue("@dolaroficial", txtOficial.Text)
-                .Parameters.AddWithValue("@dolarblue", txtBlue.Text)
-                .Parameters.AddWithValue("@dolarmayorista", txtOtro.Text)
-
-            End With
-            cmd.ExecuteNonQuery()
-            conexopc.Close()
-            MsgBox("LOS PRECIOS DE LOS DOLARES SE ACTUALIZARON", MsgBoxStyle.Information, "ACTUALIZAR")
-
-        Catch ex As Exception
-            ' Closing here lets a later call open the connection again, since opening an already
-            ' open connection throws.
-            If conexopc IsNot Nothing Then conexopc.Close()
-            MsgBox("NO FUE POSIBLE ACTULIZAR LOS PRECIOS DE LOS DOLARES", MsgBoxStyle.Critical, "ACTUALIZAR")
-        End Try
+        Return Dolares.ActualizarDolares(conexopc, txtOficial, txtBlue, txtOtro)
     End Function
 
 #End Region
 
 
 #Region "BOTON ACTUALIZAR DOLARES"
-    Private Sub BtnActuDolar_Click(sender As Object, e As EventArgs)
+    Private Sub BtnActuDolar_Click(sender As Object, e As EventArgs) Handles btnActuDolar.Click
         ActualizarDolares()
 
     End Sub
 #End Region
 
 
+#Region "ELIJO TIPO DE DOLAR"
+    ' Each rate box carries its type in Tag.
+    Private Sub txtDolar_Click(sender As Object, e As EventArgs) Handles txtOficial.Click, txtBlue.Click, txtOtro.Click
+        txtTipoDolar.Text = sender.Tag
+    End Sub
+
+    ' The current rates, so that changing one keeps the others.
+    Private Sub Facturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim tasas = CargarDolares("").Rows(0)
+        txtOficial.Text = Format(tasas(0), "0.00")
+        txtBlue.Text = Format(tasas(1), "0.00")
+        txtOtro.Text = Format(tasas(2), "0.00")
+    End Sub
+#End Region
+
+
 #Region "PINTO DIV POR TIPO DE DOLAR"
-    Function PintoTipoDolar()
-        ' Resetting all three first means any text other than exactly OFICIAL, BLUE or OTRO, case
-        ' included, highlights none.
-        txtOficial.BackColor = Color.LightGoldenrodYellow
-        txtBlue.BackColor = Color.LightGoldenrodYellow
-        txtOtro.BackColor = Color.LightGoldenrodYellow
-
-        If txtTipoDolar.Text = "OFICIAL" Then
-            txtOficial.BackColor = Color.Goldenrod
-            txtBlue.BackColor = Color.LightGoldenrodYellow
-            txtOtro.BackColor = Color.LightGoldenrodYellow
-        End If
-
-        If txtTipoDolar.Text = "BLUE" Then
-            txtOficial.BackColor = Color.LightGoldenrodYellow
-            txtBlue.BackColor = Color.Goldenrod
-            txtOtro.BackColor = Color.LightGoldenrodYellow
-        End If
-
-        If txtTipoDolar.Text = "OTRO" Then
-            txtOficial.BackColor = Color.LightGoldenrodYellow
-            txtBlue.BackColor = Color.LightGoldenrodYellow
-            txtOtro.BackColor = Color.Goldenrod
-        End If
-
+    Function PintoTipoDolar() Handles txtTipoDolar.TextChanged
+        Return Dolares.PintoTipoDolar(txtTipoDolar, txtOficial, txtBlue, txtOtro)
     End Function
 
 

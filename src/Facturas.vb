@@ -5,6 +5,77 @@ Partial Class Facturas
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.lblOficial = New System.Windows.Forms.Label()
+        Me.txtOficial = New System.Windows.Forms.TextBox()
+        Me.lblBlue = New System.Windows.Forms.Label()
+        Me.txtBlue = New System.Windows.Forms.TextBox()
+        Me.lblOtro = New System.Windows.Forms.Label()
+        Me.txtOtro = New System.Windows.Forms.TextBox()
+        Me.txtTipoDolar = New System.Windows.Forms.TextBox()
+        Me.btnActuDolar = New System.Windows.Forms.Button()
+        Me.GroupBox8.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GroupBox8
+        '
+        Me.GroupBox8.Controls.AddRange({Me.lblOficial, Me.txtOficial, Me.lblBlue, Me.txtBlue, Me.lblOtro, Me.txtOtro, Me.txtTipoDolar, Me.btnActuDolar})
+        Me.GroupBox8.Location = New System.Drawing.Point(12, 12)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(280, 110)
+        Me.GroupBox8.Text = "Dólar"
+        '
+        'lblOficial, txtOficial, lblBlue, txtBlue, lblOtro, txtOtro: each box's Tag is its type
+        '
+        Me.lblOficial.Location = New System.Drawing.Point(10, 22)
+        Me.lblOficial.Size = New System.Drawing.Size(60, 20)
+        Me.lblOficial.Text = "Oficial"
+        Me.txtOficial.Location = New System.Drawing.Point(75, 19)
+        Me.txtOficial.Name = "txtOficial"
+        Me.txtOficial.Size = New System.Drawing.Size(80, 20)
+        Me.txtOficial.Tag = "OFICIAL"
+        Me.lblBlue.Location = New System.Drawing.Point(10, 50)
+        Me.lblBlue.Size = New System.Drawing.Size(60, 20)
+        Me.lblBlue.Text = "Blue"
+        Me.txtBlue.Location = New System.Drawing.Point(75, 47)
+        Me.txtBlue.Name = "txtBlue"
+        Me.txtBlue.Size = New System.Drawing.Size(80, 20)
+        Me.txtBlue.Tag = "BLUE"
+        Me.lblOtro.Location = New System.Drawing.Point(10, 78)
+        Me.lblOtro.Size = New System.Drawing.Size(60, 20)
+        Me.lblOtro.Text = "Otro"
+        Me.txtOtro.Location = New System.Drawing.Point(75, 75)
+        Me.txtOtro.Name = "txtOtro"
+        Me.txtOtro.Size = New System.Drawing.Size(80, 20)
+        Me.txtOtro.Tag = "OTRO"
+        '
+        'txtTipoDolar
+        '
+        Me.txtTipoDolar.Location = New System.Drawing.Point(170, 19)
+        Me.txtTipoDolar.Name = "txtTipoDolar"
+        Me.txtTipoDolar.ReadOnly = True
+        Me.txtTipoDolar.Size = New System.Drawing.Size(100, 20)
+        '
+        'btnActuDolar
+        '
+        Me.btnActuDolar.Location = New System.Drawing.Point(170, 47)
+        Me.btnActuDolar.Name = "btnActuDolar"
+        Me.btnActuDolar.Size = New System.Drawing.Size(100, 48)
+        Me.btnActuDolar.Text = "Actualizar"
+        '
+        'Facturas
+        '
+        Me.ClientSize = New System.Drawing.Size(304, 134)
+        Me.Controls.Add(Me.GroupBox8)
+        Me.Name = "Facturas"
+        Me.Text = "Facturas"
+        Me.GroupBox8.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
     ''' <summary>
     ''' Handles clauses bind to these WithEvents fields, so renaming one breaks every handler that
     ''' names it. Assigning a different control to a field moves its handlers to that control.
