@@ -22,6 +22,7 @@ Public Class Principal
         Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Text = "MelmeTix"
+        Me.ClientSize = New System.Drawing.Size(1024, 700)
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
     End Sub
 

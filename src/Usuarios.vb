@@ -139,6 +139,7 @@ Public Class Usuarios
             cmd.Parameters.AddWithValue("@usuario", txtUsuario.Text)
             cmd.Parameters.AddWithValue("@contrasena", txtContrasenia.Text)
             cmd.Parameters.AddWithValue("@descripcion", ComboBox1.Text)
+            cmd.Parameters.AddWithValue("@dni", TextBox1.Text)
             cmd.ExecuteNonQuery()
             conexopc.Close()
         Catch ex As Exception
