@@ -100,7 +100,7 @@ Namespace Global.System.Data.OleDb
                 cmd.CommandText = "PRAGMA table_info(" & tabla & ")"
                 Using lector = cmd.ExecuteReader()
                     While lector.Read()
-                        If Regex.IsMatch(lector("type").ToString(), "INT|REAL", RegexOptions.IgnoreCase) Then columnas.Add(lector("name").ToString().ToLower())
+                        If Regex.IsMatch(lector("type").ToString(), "INT|DOUBLE", RegexOptions.IgnoreCase) Then columnas.Add(lector("name").ToString().ToLower())
                     End While
                 End Using
             End Using

@@ -30,6 +30,21 @@ Module Ayudas
         End Using
     End Function
 
+    ' Two articles, each price with its IVA: A1 at 121 (21%), B2 at 55,25 (10,5%).
+    Sub ArticulosDePrueba()
+        CargoArticulos("")
+        Consulta("Articulos", "INSERT INTO articulos VALUES ('A1', 'TORNILLO', 100, 0, 100, 21, 121, 0, 121, 50), ('B2', 'TUERCA', 40, 25, 50, 10.5, 55.25, 0, 55.25, 20)")
+    End Sub
+
+    ' An article typed by its code, with its quantity, and added as a line.
+    Sub Linea(remito As Remitos, codigo As String, cantidad As String)
+        remito.TextBox2.Text = codigo
+        Enter(remito.TextBox2)
+        remito.TextBox4.Text = cantidad
+        Enter(remito.TextBox4)
+        remito.btnArticulo.PerformClick()
+    End Sub
+
     ' Enter pressed on a control.
     Sub Enter(control As Control)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyEventArgs(Keys.Enter)})

@@ -1,1 +1,1 @@
-CREATE TABLE articulos (codigo TEXT, descripcion TEXT, costo REAL, recargo REAL, neto REAL, iva REAL, lista1 REAL, descuento REAL, contado REAL, stock REAL);
+CREATE TABLE articulos (codigo TEXT, descripcion TEXT, costo DOUBLE, recargo DOUBLE, neto DOUBLE, iva DOUBLE, lista1 DOUBLE, descuento DOUBLE, contado DOUBLE, stock DOUBLE);

@@ -1,1 +1,1 @@
-CREATE TABLE varios (fecha TEXT, hora TEXT, codcli TEXT, descli TEXT, total REAL, nrocomp TEXT, tipocomp TEXT, estado TEXT, contado REAL, transferencia REAL, debito REAL, credito REAL, cheque REAL, otros REAL, usuario TEXT, jornada TEXT);
+CREATE TABLE varios (fecha TEXT, hora TEXT, codcli TEXT, descli TEXT, total DOUBLE, nrocomp TEXT, tipocomp TEXT, estado TEXT, contado DOUBLE, transferencia DOUBLE, debito DOUBLE, credito DOUBLE, cheque DOUBLE, otros DOUBLE, usuario TEXT, jornada TEXT);

@@ -1,1 +1,1 @@
-CREATE TABLE varios (fecha TEXT, hora TEXT, codcli TEXT, descli TEXT, articulo TEXT, descripcion TEXT, cantidad REAL, unitario REAL, total REAL, tipocomp TEXT, estado TEXT, nroletra TEXT, usuario TEXT, jornada TEXT);
+CREATE TABLE varios (fecha TEXT, hora TEXT, codcli TEXT, descli TEXT, articulo TEXT, descripcion TEXT, cantidad DOUBLE, unitario DOUBLE, total DOUBLE, tipocomp TEXT, estado TEXT, nroletra TEXT, usuario TEXT, jornada TEXT);

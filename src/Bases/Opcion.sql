@@ -3,5 +3,5 @@ INSERT INTO usuarios (usuario, contrasena, descripcion, dni, id) VALUES ('admin'
 CREATE TABLE fechas (fecha TEXT);
 CREATE TABLE jornada (jornada TEXT, estado TEXT);
 INSERT INTO jornada VALUES ('1', 'ABIERTA');
-CREATE TABLE dolar (dolaroficial REAL, dolarblue REAL, dolarmayorista REAL);
+CREATE TABLE dolar (dolaroficial DOUBLE, dolarblue DOUBLE, dolarmayorista DOUBLE);
 INSERT INTO dolar VALUES (0, 0, 0);
