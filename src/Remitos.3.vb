@@ -366,13 +366,13 @@ Partial Public Class Remitos
         For fila = 0 To 14
             If DataGridView2.Rows(fila).Cells(0).Value <> "" Then
                 With DataGridView2.Rows(fila)
-                    lineas.Add(String.Format("{0,-10} {1,-30} {2,8} {3,12:0.00} {4,12:0.00}", .Cells(0).Value, .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value))
+                    lineas.Add(String.Format("{0,-8} {1,-28} {2,6} {3,10:0.00} {4,10:0.00}", .Cells(0).Value, .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value))
                 End With
             End If
         Next
         lineas.Add("")
         lineas.Add("TOTAL " & lblTotal.Text)
-        Dim fuente As New Font(FontFamily.GenericMonospace, 10)
+        Dim fuente As New Font(FontFamily.GenericMonospace, 9)
         For i = 0 To lineas.Count - 1
             e.Graphics.DrawString(lineas(i), fuente, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + i * 18)
         Next

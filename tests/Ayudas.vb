@@ -45,6 +45,25 @@ Module Ayudas
         remito.btnArticulo.PerformClick()
     End Sub
 
+    ' Runs what prints, and gives the text of the PDF that cups-pdf writes (or writes over) for it
+    ' in ~/PDF.
+    Function TextoImpreso(imprime As Action) As String
+        Dim carpeta = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(carpeta)
+        Dim inicio = Date.Now.AddSeconds(-1)
+        imprime()
+        For intento = 1 To 150
+            Threading.Thread.Sleep(200)
+            Dim nuevo = Directory.GetFiles(carpeta).FirstOrDefault(Function(f) File.GetLastWriteTime(f) > inicio)
+            If nuevo IsNot Nothing Then
+                Threading.Thread.Sleep(1000)
+                Dim pdftotext = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & nuevo & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Return pdftotext.StandardOutput.ReadToEnd()
+            End If
+        Next
+        Return Nothing
+    End Function
+
     ' Enter pressed on a control.
     Sub Enter(control As Control)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyEventArgs(Keys.Enter)})
