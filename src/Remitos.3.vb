@@ -392,7 +392,12 @@ Partial Public Class Remitos
     End Sub
 
     Private Sub btnWWW_Click(sender As Object, e As EventArgs) Handles btnWWW.Click
-        Process.Start("https://dolarhoy.com")
+        Try
+            Process.Start("https://dolarhoy.com")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono on Linux opens no web address itself: the desktop's opener does.
+            Process.Start("xdg-open", "https://dolarhoy.com")
+        End Try
     End Sub
 
 End Class
