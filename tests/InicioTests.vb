@@ -1,6 +1,6 @@
 Imports MelmeTix
 
-Public Class LoginTests
+Public Class InicioTests
 
     <Fact>
     Sub UnaContrasenaErradaSeRechazaYElAdministradorEntra()
@@ -23,6 +23,22 @@ Public Class LoginTests
         Assert.Equal("admin", classVariables.Usuario)
         Assert.Equal("1", classVariables.Jornada)
         login.Close()
+    End Sub
+
+    <Fact>
+    Sub ElMenuDeLaVentanaPrincipalAbreLasCincoPantallas()
+        BasesNuevas()
+        Using principal = Abrir(Of Principal)()
+            Dim pantallas As New List(Of String)
+            For Each opcion As ToolStripMenuItem In principal.MenuStrip1.Items
+                opcion.PerformClick()
+                Application.DoEvents()
+                Dim abierta = Application.OpenForms.Cast(Of Form).Last()
+                pantallas.Add(abierta.Name)
+                abierta.Close()
+            Next
+            Assert.Equal({"Remitos", "Facturas", "Usuarios", "formListaCtaCteRem", "formListaCtaCteDet"}, pantallas)
+        End Using
     End Sub
 
 End Class
