@@ -195,13 +195,7 @@ Partial Public Class Remitos
     ''' The article whose codigo is in TextBox2, or Nothing once told that there is none.
     ''' </summary>
     Function BuscoArticulo() As DataRow
-        conexart.Open()
-        Dim dt As New DataTable()
-        Dim cmd As New OleDbCommand("SELECT * FROM articulos WHERE codigo = @codigo", conexart)
-        cmd.Parameters.AddWithValue("@codigo", TextBox2.Text)
-        Dim da As New OleDbDataAdapter(cmd)
-        da.Fill(dt)
-        conexart.Close()
+        Dim dt = Cargar(conexart, "SELECT * FROM articulos WHERE codigo = @codigo", TextBox2.Text)
         If dt.Rows.Count = 0 Then
             MsgBox("EL ARTICULO " & TextBox2.Text & " NO EXISTE", vbExclamation, "ARTICULO")
             Return Nothing

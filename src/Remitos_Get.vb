@@ -11,12 +11,12 @@ Public Module Remitos_Get
 
     ' Articles whose description holds the text.
     Public Function CargoArticulos(ByVal busqueda As String) As DataTable
-        Return Cargar(conexart, "SELECT * FROM articulos WHERE descripcion LIKE @busqueda", busqueda)
+        Return Cargar(conexart, "SELECT * FROM articulos WHERE descripcion LIKE @busqueda", "%" & busqueda & "%")
     End Function
 
     ' Clients whose name holds the text.
     Public Function CargoCliente(ByVal busqueda As String) As DataTable
-        Return Cargar(conexcli, "SELECT * FROM clientes WHERE razonsoc LIKE @busqueda", busqueda)
+        Return Cargar(conexcli, "SELECT * FROM clientes WHERE razonsoc LIKE @busqueda", "%" & busqueda & "%")
     End Function
 
     ' The dollar rates: the table has a single row, so the text selects nothing.
@@ -24,11 +24,12 @@ Public Module Remitos_Get
         Return Cargar(conexopc, "SELECT * FROM dolar", busqueda)
     End Function
 
-    Private Function Cargar(conexion As OleDbConnection, consulta As String, busqueda As String) As DataTable
+    ' The rows that a query selects with its one value.
+    Friend Function Cargar(conexion As OleDbConnection, consulta As String, valor As String) As DataTable
         conexion.Open()
         Dim dt As New DataTable()
         Dim cmd As New OleDbCommand(consulta, conexion)
-        cmd.Parameters.AddWithValue("@busqueda", "%" & busqueda & "%")
+        cmd.Parameters.AddWithValue("@valor", valor)
         Dim da As New OleDbDataAdapter(cmd)
         da.Fill(dt)
         conexion.Close()
