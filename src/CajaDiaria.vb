@@ -46,9 +46,10 @@ Public Class CajaDiaria
         Me.Text = "Caja Diaria"
     End Sub
 
-    ' Each time it opens, the whole total is proposed as cash.
+    ' Each time it opens, the whole total is proposed as cash, and no earlier Aceptar stands.
     Private Sub CajaDiaria_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible Then Return
+        DialogResult = DialogResult.None
         txtContado.Text = lblImporte.Text
         For Each campo In {txtTransferencia, txtDebito, txtCredito, txtCheques, txtOtros}
             campo.Text = "0"

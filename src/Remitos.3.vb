@@ -269,6 +269,7 @@ Partial Public Class Remitos
     Private Sub btnPrecio_Click(sender As Object, e As EventArgs) Handles btnPrecio.Click
         Dim articulo = BuscoArticulo()
         If articulo Is Nothing Then Return
+        TextBox3.Text = articulo("descripcion").ToString
         For Each precio In Precios
             precio.Text = articulo(precio.Name.Substring(3)).ToString
         Next
