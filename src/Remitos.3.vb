@@ -129,23 +129,27 @@ Partial Public Class Remitos
         Dim UltimoID As String = ""
         Dim StrQueryUltID As String = ""
         StrQueryUltID = "SELECT MAX(ID)FROM remitos"
-        ' The connection is opened only for this query and closed once the reader is closed.
+        ' The connection is opened only for this query and closed after the reader, even when the
+        ' query fails.
         conexrem.Open()
-        Dim cmdOtbId As New OleDbCommand(StrQueryUltID, conexrem)
-        Dim myReader As OleDbDataReader = Nothing
-        myReader = cmdOtbId.ExecuteReader
-        If myReader.Read Then
-            If myReader.Item(0).ToString <> "" Then
-                ' MAX returns NULL on an empty table, which reads back as an empty string, so
-                ' numbering starts at 1. Otherwise the text and the number are added as numbers,
-                ' so 41 becomes 42.
-                UltimoID = myReader.Item(0).ToString + 1
-            Else
-                UltimoID = 1
+        Try
+            Dim cmdOtbId As New OleDbCommand(StrQueryUltID, conexrem)
+            Dim myReader As OleDbDataReader = Nothing
+            myReader = cmdOtbId.ExecuteReader
+            If myReader.Read Then
+                If myReader.Item(0).ToString <> "" Then
+                    ' MAX returns NULL on an empty table, which reads back as an empty string, so
+                    ' numbering starts at 1. Otherwise the text and the number are added as numbers,
+                    ' so 41 becomes 42.
+                    UltimoID = myReader.Item(0).ToString + 1
+                Else
+                    UltimoID = 1
+                End If
             End If
-        End If
-        myReader.Close()
-        conexrem.Close()
+            myReader.Close()
+        Finally
+            conexrem.Close()
+        End Try
         ' Pads to eight digits, so 42 is shown as 00000042. Longer numbers are not cut. If no row
         ' were read, UltimoID stays empty and eight zeros are shown.
         txtRemito.Text = UltimoID.PadLeft(8, "0")

@@ -99,34 +99,37 @@ Partial Public Class Remitos
         ' 0 and 2 are saved as renglon 1 and 3.
         For fila = 0 To 14
             If DataGridView2.Rows(fila).Cells(0).Value <> "" Then
-                ' The connection is opened and closed once per row. There is no Try here, so a
-                ' failed insert reaches the caller.
+                ' The connection is opened and closed once per row. There is no Catch here, so a
+                ' failed insert reaches the caller, after Finally has closed the connection.
                 conexrem.Open()
-                Dim sqlrem11 As String
-                sqlrem11 = "INSERT INTO articulos (nroletra,fecha,hora,dolar,renglon,codigo,descripcion,cantidad,unitario,total,iva,neto,tasaiva,totalneto,tipocomp,estado,usuario,jornada,codcli) VALUES (@nroletra,@fecha,@hora,@dolar,@renglon,@codigo,@descripcion,@cantidad,@unitario,@total,@iva,@neto,@tasaiva,@totalneto,@tipocomp,@estado,@usuario,@jornada,@codcli)"
-                Dim cmdrem11 As New OleDbCommand(sqlrem11, conexrem)
-                cmdrem11.Parameters.AddWithValue("@nroletra", Me.txtRemito.Text)
-                cmdrem11.Parameters.AddWithValue("@fecha", txtFecha.Text)
-                cmdrem11.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
-                cmdrem11.Parameters.AddWithValue("@dolar", 0)
-                cmdrem11.Parameters.AddWithValue("@renglon", fila + 1)
-                cmdrem11.Parameters.AddWithValue("@codigo", DataGridView2.Rows(fila).Cells(0).Value)
-                cmdrem11.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
-                cmdrem11.Parameters.AddWithValue("@cantidad", DataGridView2.Rows(fila).Cells(2).Value)
-                cmdrem11.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
-                cmdrem11.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
-                cmdrem11.Parameters.AddWithValue("@iva", DataGridView2.Rows(fila).Cells(5).Value)
-                cmdrem11.Parameters.AddWithValue("@neto", DataGridView2.Rows(fila).Cells(6).Value)
-                cmdrem11.Parameters.AddWithValue("@tasaiva", DataGridView2.Rows(fila).Cells(7).Value)
-                cmdrem11.Parameters.AddWithValue("@totalneto", DataGridView2.Rows(fila).Cells(8).Value)
-                cmdrem11.Parameters.AddWithValue("@tipocomp", "RemitoCdo")
-                cmdrem11.Parameters.AddWithValue("@estado", "Emitido")
-                cmdrem11.Parameters.AddWithValue("@usuario", classVariables.Usuario)
-                cmdrem11.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-                cmdrem11.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
-                Dim IdInsertado10 As Integer
-                IdInsertado10 = CInt(cmdrem11.ExecuteScalar())
-                conexrem.Close()
+                Try
+                    Dim sqlrem11 As String
+                    sqlrem11 = "INSERT INTO articulos (nroletra,fecha,hora,dolar,renglon,codigo,descripcion,cantidad,unitario,total,iva,neto,tasaiva,totalneto,tipocomp,estado,usuario,jornada,codcli) VALUES (@nroletra,@fecha,@hora,@dolar,@renglon,@codigo,@descripcion,@cantidad,@unitario,@total,@iva,@neto,@tasaiva,@totalneto,@tipocomp,@estado,@usuario,@jornada,@codcli)"
+                    Dim cmdrem11 As New OleDbCommand(sqlrem11, conexrem)
+                    cmdrem11.Parameters.AddWithValue("@nroletra", Me.txtRemito.Text)
+                    cmdrem11.Parameters.AddWithValue("@fecha", txtFecha.Text)
+                    cmdrem11.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
+                    cmdrem11.Parameters.AddWithValue("@dolar", 0)
+                    cmdrem11.Parameters.AddWithValue("@renglon", fila + 1)
+                    cmdrem11.Parameters.AddWithValue("@codigo", DataGridView2.Rows(fila).Cells(0).Value)
+                    cmdrem11.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
+                    cmdrem11.Parameters.AddWithValue("@cantidad", DataGridView2.Rows(fila).Cells(2).Value)
+                    cmdrem11.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
+                    cmdrem11.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
+                    cmdrem11.Parameters.AddWithValue("@iva", DataGridView2.Rows(fila).Cells(5).Value)
+                    cmdrem11.Parameters.AddWithValue("@neto", DataGridView2.Rows(fila).Cells(6).Value)
+                    cmdrem11.Parameters.AddWithValue("@tasaiva", DataGridView2.Rows(fila).Cells(7).Value)
+                    cmdrem11.Parameters.AddWithValue("@totalneto", DataGridView2.Rows(fila).Cells(8).Value)
+                    cmdrem11.Parameters.AddWithValue("@tipocomp", "RemitoCdo")
+                    cmdrem11.Parameters.AddWithValue("@estado", "Emitido")
+                    cmdrem11.Parameters.AddWithValue("@usuario", classVariables.Usuario)
+                    cmdrem11.Parameters.AddWithValue("@jornada", classVariables.Jornada)
+                    cmdrem11.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
+                    Dim IdInsertado10 As Integer
+                    IdInsertado10 = CInt(cmdrem11.ExecuteScalar())
+                Finally
+                    conexrem.Close()
+                End Try
             End If
         Next fila
     End Function
@@ -136,33 +139,37 @@ Partial Public Class Remitos
         ' The same 15-row rule and renglon numbering apply as for the cash lines.
         For fila = 0 To 14
             If DataGridView2.Rows(fila).Cells(0).Value <> "" Then
-                ' There is no Try here, so a failed insert reaches the caller.
+                ' There is no Catch here, so a failed insert reaches the caller, after Finally has
+                ' closed the connection.
                 conexrem.Open()
-                Dim sqlrem11 As String
-                sqlrem11 = "INSERT INTO articulos (nroletra,fecha,hora,dolar,renglon,codigo,descripcion,cantidad,unitario,total,iva,neto,tasaiva,totalneto,tipocomp,estado,usuario,jornada,codcli) VALUES (@nroletra,@fecha,@hora,@dolar,@renglon,@codigo,@descripcion,@cantidad,@unitario,@total,@iva,@neto,@tasaiva,@totalneto,@tipocomp,@estado,@usuario,@jornada,@codcli)"
-                Dim cmdrem11 As New OleDbCommand(sqlrem11, conexrem)
-                cmdrem11.Parameters.AddWithValue("@nroletra", Me.txtRemito.Text)
-                cmdrem11.Parameters.AddWithValue("@fecha", txtFecha.Text)
-                cmdrem11.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
-                cmdrem11.Parameters.AddWithValue("@dolar", 0)
-                cmdrem11.Parameters.AddWithValue("@renglon", fila + 1)
-                cmdrem11.Parameters.AddWithValue("@codigo", DataGridView2.Rows(fila).Cells(0).Value)
-                cmdrem11.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
-                cmdrem11.Parameters.AddWithValue("@cantidad", DataGridView2.Rows(fila).Cells(2).Value)
-                cmdrem11.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
-                cmdrem11.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
-                cmdrem11.Parameters.AddWithValue("@iva", DataGridView2.Rows(fila).Cells(5).Value)
-                cmdrem11.Parameters.AddWithValue("@neto", DataGridView2.Rows(fila).Cells(6).Value)
-                cmdrem11.Parameters.AddWithValue("@tasaiva", DataGridView2.Rows(fila).Cells(7).Value)
-                cmdrem11.Parameters.AddWithValue("@totalneto", DataGridView2.Rows(fila).Cells(8).Value)
-                cmdrem11.Parameters.AddWithValue("@tipocomp", "RemitoCC")
-                cmdrem11.Parameters.AddWithValue("@estado", "Emitido")
-                cmdrem11.Parameters.AddWithValue("@usuario", classVariables.Usuario)
-                cmdrem11.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-                cmdrem11.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
-                Dim IdInsertado11 As Integer
-                IdInsertado11 = CInt(cmdrem11.ExecuteScalar())
-                conexrem.Close()
+                Try
+                    Dim sqlrem11 As String
+                    sqlrem11 = "INSERT INTO articulos (nroletra,fecha,hora,dolar,renglon,codigo,descripcion,cantidad,unitario,total,iva,neto,tasaiva,totalneto,tipocomp,estado,usuario,jornada,codcli) VALUES (@nroletra,@fecha,@hora,@dolar,@renglon,@codigo,@descripcion,@cantidad,@unitario,@total,@iva,@neto,@tasaiva,@totalneto,@tipocomp,@estado,@usuario,@jornada,@codcli)"
+                    Dim cmdrem11 As New OleDbCommand(sqlrem11, conexrem)
+                    cmdrem11.Parameters.AddWithValue("@nroletra", Me.txtRemito.Text)
+                    cmdrem11.Parameters.AddWithValue("@fecha", txtFecha.Text)
+                    cmdrem11.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
+                    cmdrem11.Parameters.AddWithValue("@dolar", 0)
+                    cmdrem11.Parameters.AddWithValue("@renglon", fila + 1)
+                    cmdrem11.Parameters.AddWithValue("@codigo", DataGridView2.Rows(fila).Cells(0).Value)
+                    cmdrem11.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
+                    cmdrem11.Parameters.AddWithValue("@cantidad", DataGridView2.Rows(fila).Cells(2).Value)
+                    cmdrem11.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
+                    cmdrem11.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
+                    cmdrem11.Parameters.AddWithValue("@iva", DataGridView2.Rows(fila).Cells(5).Value)
+                    cmdrem11.Parameters.AddWithValue("@neto", DataGridView2.Rows(fila).Cells(6).Value)
+                    cmdrem11.Parameters.AddWithValue("@tasaiva", DataGridView2.Rows(fila).Cells(7).Value)
+                    cmdrem11.Parameters.AddWithValue("@totalneto", DataGridView2.Rows(fila).Cells(8).Value)
+                    cmdrem11.Parameters.AddWithValue("@tipocomp", "RemitoCC")
+                    cmdrem11.Parameters.AddWithValue("@estado", "Emitido")
+                    cmdrem11.Parameters.AddWithValue("@usuario", classVariables.Usuario)
+                    cmdrem11.Parameters.AddWithValue("@jornada", classVariables.Jornada)
+                    cmdrem11.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
+                    Dim IdInsertado11 As Integer
+                    IdInsertado11 = CInt(cmdrem11.ExecuteScalar())
+                Finally
+                    conexrem.Close()
+                End Try
             End If
         Next fila
     End Function
@@ -171,37 +178,40 @@ Partial Public Class Remitos
         Dim fila As Integer
         For fila = 0 To 14
             If DataGridView2.Rows(fila).Cells(0).Value <> "" Then
-                ' There is no Try here, so a failed insert reaches the caller, and rows saved
-                ' before it stay saved.
+                ' There is no Catch here, so a failed insert reaches the caller, after Finally has
+                ' closed the connection, and rows saved before it stay saved.
                 conexhis.Open()
-                Dim sqlhis As String
-                sqlhis = "INSERT INTO varios (fecha,hora,codcli,descli,articulo,descripcion,cantidad,unitario,total,tipocomp,estado,nroletra,usuario,jornada) VALUES (@fecha,@hora,@codcli,@descli,@articulo,@descripcion,@cantidad,@unitario,@total,@tipocomp,@estado,@nroletra,@usuario,@jornada)"
-                Dim cmdhis As New OleDbCommand(sqlhis, conexhis)
-                cmdhis.Parameters.AddWithValue("@fecha", txtFecha.Text)
-                cmdhis.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
-                cmdhis.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
-                cmdhis.Parameters.AddWithValue("@descli", Me.TextBox11.Text)
-                cmdhis.Parameters.AddWithValue("@articulo", DataGridView2.Rows(fila).Cells(0).Value)
-                cmdhis.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
-                ' The quantity is stored negated to record stock going out. For example, 3 units
-                ' delivered become -3 in the history.
-                cmdhis.Parameters.AddWithValue("@cantidad", -DataGridView2.Rows(fila).Cells(2).Value)
-                cmdhis.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
-                cmdhis.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
-                cmdhis.Parameters.AddWithValue("@tipocomp", "RemitoCdo")
-                cmdhis.Parameters.AddWithValue("@estado", "Emitido")
-                ' History entries are numbered with classVariables.NumeroComprobante, not
-                ' txtRemito. When it is empty, "0" is stored instead.
-                If classVariables.NumeroComprobante <> "" Then
-                    cmdhis.Parameters.AddWithValue("@nroletra", classVariables.NumeroComprobante)
-                Else
-                    cmdhis.Parameters.AddWithValue("@nroletra", "0")
-                End If
-                cmdhis.Parameters.AddWithValue("@usuario", classVariables.Usuario)
-                cmdhis.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-                Dim IdInsertado34 As Integer
-                IdInsertado34 = CInt(cmdhis.ExecuteScalar())
-                conexhis.Close()
+                Try
+                    Dim sqlhis As String
+                    sqlhis = "INSERT INTO varios (fecha,hora,codcli,descli,articulo,descripcion,cantidad,unitario,total,tipocomp,estado,nroletra,usuario,jornada) VALUES (@fecha,@hora,@codcli,@descli,@articulo,@descripcion,@cantidad,@unitario,@total,@tipocomp,@estado,@nroletra,@usuario,@jornada)"
+                    Dim cmdhis As New OleDbCommand(sqlhis, conexhis)
+                    cmdhis.Parameters.AddWithValue("@fecha", txtFecha.Text)
+                    cmdhis.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
+                    cmdhis.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
+                    cmdhis.Parameters.AddWithValue("@descli", Me.TextBox11.Text)
+                    cmdhis.Parameters.AddWithValue("@articulo", DataGridView2.Rows(fila).Cells(0).Value)
+                    cmdhis.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
+                    ' The quantity is stored negated to record stock going out. For example, 3 units
+                    ' delivered become -3 in the history.
+                    cmdhis.Parameters.AddWithValue("@cantidad", -DataGridView2.Rows(fila).Cells(2).Value)
+                    cmdhis.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
+                    cmdhis.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
+                    cmdhis.Parameters.AddWithValue("@tipocomp", "RemitoCdo")
+                    cmdhis.Parameters.AddWithValue("@estado", "Emitido")
+                    ' History entries are numbered with classVariables.NumeroComprobante, not
+                    ' txtRemito. When it is empty, "0" is stored instead.
+                    If classVariables.NumeroComprobante <> "" Then
+                        cmdhis.Parameters.AddWithValue("@nroletra", classVariables.NumeroComprobante)
+                    Else
+                        cmdhis.Parameters.AddWithValue("@nroletra", "0")
+                    End If
+                    cmdhis.Parameters.AddWithValue("@usuario", classVariables.Usuario)
+                    cmdhis.Parameters.AddWithValue("@jornada", classVariables.Jornada)
+                    Dim IdInsertado34 As Integer
+                    IdInsertado34 = CInt(cmdhis.ExecuteScalar())
+                Finally
+                    conexhis.Close()
+                End Try
             End If
         Next fila
     End Function
@@ -211,32 +221,35 @@ Partial Public Class Remitos
         For fila = 0 To 14
             If DataGridView2.Rows(fila).Cells(0).Value <> "" Then
                 conexhis.Open()
-                Dim sqlhis As String
-                sqlhis = "INSERT INTO varios (fecha,hora,codcli,descli,articulo,descripcion,cantidad,unitario,total,tipocomp,estado,nroletra,usuario,jornada) VALUES (@fecha,@hora,@codcli,@descli,@articulo,@descripcion,@cantidad,@unitario,@total,@tipocomp,@estado,@nroletra,@usuario,@jornada)"
-                Dim cmdhis As New OleDbCommand(sqlhis, conexhis)
-                cmdhis.Parameters.AddWithValue("@fecha", txtFecha.Text)
-                cmdhis.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
-                cmdhis.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
-                cmdhis.Parameters.AddWithValue("@descli", Me.TextBox11.Text)
-                cmdhis.Parameters.AddWithValue("@articulo", DataGridView2.Rows(fila).Cells(0).Value)
-                cmdhis.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
-                ' The quantity is negated here as well, so account notes also record stock going
-                ' out.
-                cmdhis.Parameters.AddWithValue("@cantidad", -DataGridView2.Rows(fila).Cells(2).Value)
-                cmdhis.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
-                cmdhis.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
-                cmdhis.Parameters.AddWithValue("@tipocomp", "RemitoCC")
-                cmdhis.Parameters.AddWithValue("@estado", "Emitido")
-                If classVariables.NumeroComprobante <> "" Then
-                    cmdhis.Parameters.AddWithValue("@nroletra", classVariables.NumeroComprobante)
-                Else
-                    cmdhis.Parameters.AddWithValue("@nroletra", "0")
-                End If
-                cmdhis.Parameters.AddWithValue("@usuario", classVariables.Usuario)
-                cmdhis.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-                Dim IdInsertado34 As Integer
-                IdInsertado34 = CInt(cmdhis.ExecuteScalar())
-                conexhis.Close()
+                Try
+                    Dim sqlhis As String
+                    sqlhis = "INSERT INTO varios (fecha,hora,codcli,descli,articulo,descripcion,cantidad,unitario,total,tipocomp,estado,nroletra,usuario,jornada) VALUES (@fecha,@hora,@codcli,@descli,@articulo,@descripcion,@cantidad,@unitario,@total,@tipocomp,@estado,@nroletra,@usuario,@jornada)"
+                    Dim cmdhis As New OleDbCommand(sqlhis, conexhis)
+                    cmdhis.Parameters.AddWithValue("@fecha", txtFecha.Text)
+                    cmdhis.Parameters.AddWithValue("@hora", DateTime.Now.ToString("HH:mm:ss"))
+                    cmdhis.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
+                    cmdhis.Parameters.AddWithValue("@descli", Me.TextBox11.Text)
+                    cmdhis.Parameters.AddWithValue("@articulo", DataGridView2.Rows(fila).Cells(0).Value)
+                    cmdhis.Parameters.AddWithValue("@descripcion", DataGridView2.Rows(fila).Cells(1).Value)
+                    ' The quantity is negated here as well, so account notes also record stock going
+                    ' out.
+                    cmdhis.Parameters.AddWithValue("@cantidad", -DataGridView2.Rows(fila).Cells(2).Value)
+                    cmdhis.Parameters.AddWithValue("@unitario", DataGridView2.Rows(fila).Cells(3).Value)
+                    cmdhis.Parameters.AddWithValue("@total", DataGridView2.Rows(fila).Cells(4).Value)
+                    cmdhis.Parameters.AddWithValue("@tipocomp", "RemitoCC")
+                    cmdhis.Parameters.AddWithValue("@estado", "Emitido")
+                    If classVariables.NumeroComprobante <> "" Then
+                        cmdhis.Parameters.AddWithValue("@nroletra", classVariables.NumeroComprobante)
+                    Else
+                        cmdhis.Parameters.AddWithValue("@nroletra", "0")
+                    End If
+                    cmdhis.Parameters.AddWithValue("@usuario", classVariables.Usuario)
+                    cmdhis.Parameters.AddWithValue("@jornada", classVariables.Jornada)
+                    Dim IdInsertado34 As Integer
+                    IdInsertado34 = CInt(cmdhis.ExecuteScalar())
+                Finally
+                    conexhis.Close()
+                End Try
             End If
         Next fila
     End Function

@@ -123,6 +123,7 @@ Public Class Usuarios
             conexopc.Close()
 
         Catch ex As Exception
+            conexopc.Close()
             MsgBox("NO SE PUDO AGREGAR EL USUARIO", vbCritical, "ERROR")
 
         End Try
@@ -143,6 +144,7 @@ Public Class Usuarios
             cmd.ExecuteNonQuery()
             conexopc.Close()
         Catch ex As Exception
+            conexopc.Close()
             MsgBox("NO SE PUDO ACTUALIZAR EL USUARIO", vbCritical, "ERROR")
         End Try
     End Function
@@ -157,6 +159,7 @@ Public Class Usuarios
             conexopc.Close()
 
         Catch ex As Exception
+            conexopc.Close()
             MsgBox("NO SE PUDO ELIMINAR EL USUARIO", vbCritical, "ERROR")
         End Try
     End Function
@@ -174,7 +177,7 @@ Public Class Usuarios
         Dim comandoContador As OleDbCommand = New OleDbCommand(checkMaxId, conexopc)
         Dim readContador As OleDbDataReader = comandoContador.ExecuteReader()
         If readContador.Read Then
-            sqlMaxId = CStr(readContador(0).ToString + 1)
+            sqlMaxId = CStr(Val(readContador(0).ToString) + 1)
         End If
         readContador.Close()
         conexopc.Close()

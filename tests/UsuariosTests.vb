@@ -34,6 +34,13 @@ Public Class UsuariosTests
             Assert.Equal({"Esta seguro de Guardar/Actualizar el Usuario: juan"}, dialogos.Mensajes)
             Assert.Equal("juan", usuarios.DataGridView2.Rows(1).Cells("usuario").Value)
             Assert.Equal("", usuarios.txtUsuario.Text)
+            ' A name that the table's key refuses is told, and the list still reloads.
+            Consulta("Opcion", "CREATE UNIQUE INDEX usuario ON usuarios (usuario)")
+            usuarios.btnNuevo.PerformClick()
+            usuarios.txtUsuario.Text = "juan"
+            usuarios.btnGuardar.PerformClick()
+            Assert.Equal("NO SE PUDO AGREGAR EL USUARIO", dialogos.Mensajes.Last())
+            Assert.Equal(2, usuarios.DataGridView2.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         End Using
         Assert.True(Ingresa("juan", "1234"))
     End Sub
