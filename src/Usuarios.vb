@@ -165,6 +165,7 @@ Public Class Usuarios
     End Function
 
     Function Blanquear()
+        TextBox1.Text = ""
         txtUsuario.Text = ""
         txtContrasenia.Text = ""
         ComboBox1.Text = ""

@@ -34,6 +34,9 @@ Public Class UsuariosTests
             Assert.Equal({"Esta seguro de Guardar/Actualizar el Usuario: juan"}, dialogos.Mensajes)
             Assert.Equal("juan", usuarios.DataGridView2.Rows(1).Cells("usuario").Value)
             Assert.Equal("", usuarios.txtUsuario.Text)
+            ' Without Nuevo or a row clicked, Guardar changes no user: juan stays.
+            usuarios.txtUsuario.Text = "pedro"
+            usuarios.btnGuardar.PerformClick()
             ' A name that the table's key refuses is told, and the list still reloads.
             Consulta("Opcion", "CREATE UNIQUE INDEX usuario ON usuarios (usuario)")
             usuarios.btnNuevo.PerformClick()
