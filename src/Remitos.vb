@@ -1,592 +1,402 @@
 Imports System.Data.OleDb
+Imports System.Data.SqlClient
+Imports System.Drawing.Printing.PrintDocument
+Imports System.Drawing.Printing
+Imports System.Drawing
+Imports Microsoft.VisualBasic
+Imports Microsoft.ReportingServices
+Imports System.Data.Odbc
+Imports MelmeTix.Conexiones
+Imports MelmeTix.Remitos_Get
 
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Remitos
     Inherits System.Windows.Forms.Form
 
-    'Requerido por el Diseñador de Windows Forms
-    Private components As System.ComponentModel.IContainer
 
-    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
-    <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent()
-        Me.Label8 = New System.Windows.Forms.Label()
-        Me.txtRemito = New System.Windows.Forms.TextBox()
-        Me.Label16 = New System.Windows.Forms.Label()
-        Me.txtFecha = New System.Windows.Forms.TextBox()
-        Me.RadioContado = New System.Windows.Forms.RadioButton()
-        Me.RadioCtaCte = New System.Windows.Forms.RadioButton()
-        Me.txtVacio = New System.Windows.Forms.TextBox()
-        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
-        Me.lblOficial = New System.Windows.Forms.Label()
-        Me.txtOficial = New System.Windows.Forms.TextBox()
-        Me.lblBlue = New System.Windows.Forms.Label()
-        Me.txtBlue = New System.Windows.Forms.TextBox()
-        Me.lblOtro = New System.Windows.Forms.Label()
-        Me.txtOtro = New System.Windows.Forms.TextBox()
-        Me.txtTipoDolar = New System.Windows.Forms.TextBox()
-        Me.btnActuDolar = New System.Windows.Forms.Button()
-        Me.btnWWW = New System.Windows.Forms.Button()
-        Me.DataGridView5 = New System.Windows.Forms.DataGridView()
-        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.Label9 = New System.Windows.Forms.Label()
-        Me.TextBox10 = New System.Windows.Forms.TextBox()
-        Me.Label10 = New System.Windows.Forms.Label()
-        Me.TextBox11 = New System.Windows.Forms.TextBox()
-        Me.Label11 = New System.Windows.Forms.Label()
-        Me.TextBox12 = New System.Windows.Forms.TextBox()
-        Me.Label12 = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.Label13 = New System.Windows.Forms.Label()
-        Me.TextBox13 = New System.Windows.Forms.TextBox()
-        Me.Label14 = New System.Windows.Forms.Label()
-        Me.TextBox14 = New System.Windows.Forms.TextBox()
-        Me.Label15 = New System.Windows.Forms.Label()
-        Me.TextBox15 = New System.Windows.Forms.TextBox()
-        Me.DataGridView3 = New System.Windows.Forms.DataGridView()
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.TextBox2 = New System.Windows.Forms.TextBox()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.TextBox3 = New System.Windows.Forms.TextBox()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.TextBox4 = New System.Windows.Forms.TextBox()
-        Me.Label4 = New System.Windows.Forms.Label()
-        Me.TextBox5 = New System.Windows.Forms.TextBox()
-        Me.Label5 = New System.Windows.Forms.Label()
-        Me.TextBox6 = New System.Windows.Forms.TextBox()
-        Me.Label21 = New System.Windows.Forms.Label()
-        Me.TextBox9 = New System.Windows.Forms.TextBox()
-        Me.btnArticulo = New System.Windows.Forms.Button()
-        Me.btnPrecio = New System.Windows.Forms.Button()
-        Me.Label6 = New System.Windows.Forms.Label()
-        Me.TextBox7 = New System.Windows.Forms.TextBox()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.Label33 = New System.Windows.Forms.Label()
-        Me.txtCosto = New System.Windows.Forms.TextBox()
-        Me.Label32 = New System.Windows.Forms.Label()
-        Me.txtRecargo = New System.Windows.Forms.TextBox()
-        Me.Label25 = New System.Windows.Forms.Label()
-        Me.txtNeto = New System.Windows.Forms.TextBox()
-        Me.Label28 = New System.Windows.Forms.Label()
-        Me.txtIva = New System.Windows.Forms.TextBox()
-        Me.Label29 = New System.Windows.Forms.Label()
-        Me.txtLista1 = New System.Windows.Forms.TextBox()
-        Me.Label30 = New System.Windows.Forms.Label()
-        Me.txtDescuento = New System.Windows.Forms.TextBox()
-        Me.Label34 = New System.Windows.Forms.Label()
-        Me.txtContado = New System.Windows.Forms.TextBox()
-        Me.Button5 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
-        Me.btnImprimir = New System.Windows.Forms.Button()
-        Me.btnCancelar = New System.Windows.Forms.Button()
-        Me.Label22 = New System.Windows.Forms.Label()
-        Me.lblTotal = New System.Windows.Forms.Label()
-        CType(Me.DataGridView5, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupBox8.SuspendLayout()
-        Me.GroupBox2.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
-        Me.GroupBox4.SuspendLayout()
-        Me.SuspendLayout()
-        Me.Label8.Location = New System.Drawing.Point(12, 14)
-        Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(70, 20)
-        Me.Label8.Text = "REMITO"
-        Me.txtRemito.ReadOnly = True
-        Me.txtRemito.Location = New System.Drawing.Point(85, 11)
-        Me.txtRemito.Name = "txtRemito"
-        Me.txtRemito.Size = New System.Drawing.Size(100, 20)
-        Me.txtRemito.TabIndex = 20
-        Me.Label16.Location = New System.Drawing.Point(200, 14)
-        Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(45, 20)
-        Me.Label16.Text = "Fecha:"
-        Me.txtFecha.Location = New System.Drawing.Point(250, 11)
-        Me.txtFecha.Name = "txtFecha"
-        Me.txtFecha.Size = New System.Drawing.Size(90, 20)
-        Me.txtFecha.TabIndex = 21
-        Me.RadioContado.Checked = True
-        Me.RadioContado.Location = New System.Drawing.Point(360, 11)
-        Me.RadioContado.Name = "RadioContado"
-        Me.RadioContado.Size = New System.Drawing.Size(85, 20)
-        Me.RadioContado.TabIndex = 22
-        Me.RadioContado.Text = "Contado"
-        Me.RadioCtaCte.Location = New System.Drawing.Point(450, 11)
-        Me.RadioCtaCte.Name = "RadioCtaCte"
-        Me.RadioCtaCte.Size = New System.Drawing.Size(100, 20)
-        Me.RadioCtaCte.TabIndex = 23
-        Me.RadioCtaCte.Text = "Cta. Cte."
-        Me.txtVacio.Visible = False
-        Me.txtVacio.Location = New System.Drawing.Point(0, 0)
-        Me.txtVacio.Name = "txtVacio"
-        Me.txtVacio.Size = New System.Drawing.Size(10, 20)
-        Me.GroupBox8.Controls.AddRange({Me.lblOficial, Me.txtOficial, Me.lblBlue, Me.txtBlue, Me.lblOtro, Me.txtOtro, Me.txtTipoDolar, Me.btnActuDolar, Me.btnWWW, Me.DataGridView5})
-        Me.GroupBox8.Location = New System.Drawing.Point(560, 2)
-        Me.GroupBox8.Name = "GroupBox8"
-        Me.GroupBox8.Size = New System.Drawing.Size(430, 110)
-        Me.GroupBox8.TabIndex = 30
-        Me.GroupBox8.Text = "Dólar"
-        Me.lblOficial.Location = New System.Drawing.Point(10, 22)
-        Me.lblOficial.Name = "lblOficial"
-        Me.lblOficial.Size = New System.Drawing.Size(50, 20)
-        Me.lblOficial.Text = "Oficial"
-        Me.txtOficial.Tag = "OFICIAL"
-        Me.txtOficial.Location = New System.Drawing.Point(65, 19)
-        Me.txtOficial.Name = "txtOficial"
-        Me.txtOficial.Size = New System.Drawing.Size(75, 20)
-        Me.txtOficial.TabIndex = 0
-        Me.lblBlue.Location = New System.Drawing.Point(10, 50)
-        Me.lblBlue.Name = "lblBlue"
-        Me.lblBlue.Size = New System.Drawing.Size(50, 20)
-        Me.lblBlue.Text = "Blue"
-        Me.txtBlue.Tag = "BLUE"
-        Me.txtBlue.Location = New System.Drawing.Point(65, 47)
-        Me.txtBlue.Name = "txtBlue"
-        Me.txtBlue.Size = New System.Drawing.Size(75, 20)
-        Me.txtBlue.TabIndex = 1
-        Me.lblOtro.Location = New System.Drawing.Point(10, 78)
-        Me.lblOtro.Name = "lblOtro"
-        Me.lblOtro.Size = New System.Drawing.Size(50, 20)
-        Me.lblOtro.Text = "Otro"
-        Me.txtOtro.Tag = "OTRO"
-        Me.txtOtro.Location = New System.Drawing.Point(65, 75)
-        Me.txtOtro.Name = "txtOtro"
-        Me.txtOtro.Size = New System.Drawing.Size(75, 20)
-        Me.txtOtro.TabIndex = 2
-        Me.txtTipoDolar.ReadOnly = True
-        Me.txtTipoDolar.Location = New System.Drawing.Point(150, 19)
-        Me.txtTipoDolar.Name = "txtTipoDolar"
-        Me.txtTipoDolar.Size = New System.Drawing.Size(90, 20)
-        Me.txtTipoDolar.TabIndex = 3
-        Me.btnActuDolar.Location = New System.Drawing.Point(150, 45)
-        Me.btnActuDolar.Name = "btnActuDolar"
-        Me.btnActuDolar.Size = New System.Drawing.Size(90, 26)
-        Me.btnActuDolar.TabIndex = 4
-        Me.btnActuDolar.Text = "Actualizar"
-        Me.btnWWW.Location = New System.Drawing.Point(150, 75)
-        Me.btnWWW.Name = "btnWWW"
-        Me.btnWWW.Size = New System.Drawing.Size(90, 26)
-        Me.btnWWW.TabIndex = 5
-        Me.btnWWW.Text = "Cotizaciones"
-        Me.DataGridView5.Location = New System.Drawing.Point(250, 15)
-        Me.DataGridView5.Name = "DataGridView5"
-        Me.DataGridView5.Size = New System.Drawing.Size(170, 88)
-        Me.DataGridView5.TabIndex = 6
-        Me.GroupBox2.Controls.AddRange({Me.Label9, Me.TextBox10, Me.Label10, Me.TextBox11, Me.Label11, Me.TextBox12, Me.Label12, Me.ComboBox1, Me.Label13, Me.TextBox13, Me.Label14, Me.TextBox14, Me.Label15, Me.TextBox15, Me.DataGridView3})
-        Me.GroupBox2.Location = New System.Drawing.Point(12, 118)
-        Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(978, 120)
-        Me.GroupBox2.TabIndex = 10
-        Me.GroupBox2.Text = "Cliente"
-        Me.Label9.Location = New System.Drawing.Point(10, 18)
-        Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(80, 18)
-        Me.Label9.Text = "Código"
-        Me.TextBox10.Location = New System.Drawing.Point(10, 36)
-        Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.Size = New System.Drawing.Size(80, 20)
-        Me.TextBox10.TabIndex = 0
-        Me.Label10.Location = New System.Drawing.Point(100, 18)
-        Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(100, 18)
-        Me.Label10.Text = "Razón social"
-        Me.TextBox11.Location = New System.Drawing.Point(100, 36)
-        Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Size = New System.Drawing.Size(230, 20)
-        Me.TextBox11.TabIndex = 1
-        Me.Label11.Location = New System.Drawing.Point(340, 18)
-        Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(80, 18)
-        Me.Label11.Text = "CUIT"
-        Me.TextBox12.Location = New System.Drawing.Point(340, 36)
-        Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Size = New System.Drawing.Size(110, 20)
-        Me.TextBox12.TabIndex = 2
-        Me.Label12.Location = New System.Drawing.Point(460, 18)
-        Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(80, 18)
-        Me.Label12.Text = "IVA"
-        Me.ComboBox1.Location = New System.Drawing.Point(460, 36)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(170, 21)
-        Me.ComboBox1.TabIndex = 3
-        Me.Label13.Location = New System.Drawing.Point(10, 62)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(80, 18)
-        Me.Label13.Text = "Domicilio"
-        Me.TextBox13.Location = New System.Drawing.Point(10, 80)
-        Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Size = New System.Drawing.Size(230, 20)
-        Me.TextBox13.TabIndex = 4
-        Me.Label14.Location = New System.Drawing.Point(250, 62)
-        Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(80, 18)
-        Me.Label14.Text = "Ciudad"
-        Me.TextBox14.Location = New System.Drawing.Point(250, 80)
-        Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(180, 20)
-        Me.TextBox14.TabIndex = 5
-        Me.Label15.Location = New System.Drawing.Point(440, 62)
-        Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(80, 18)
-        Me.Label15.Text = "Provincia"
-        Me.TextBox15.Location = New System.Drawing.Point(440, 80)
-        Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Size = New System.Drawing.Size(190, 20)
-        Me.TextBox15.TabIndex = 6
-        Me.DataGridView3.Location = New System.Drawing.Point(640, 12)
-        Me.DataGridView3.Name = "DataGridView3"
-        Me.DataGridView3.Size = New System.Drawing.Size(330, 100)
-        Me.DataGridView3.TabIndex = 7
-        Me.GroupBox1.Controls.AddRange({Me.Label1, Me.TextBox2, Me.Label2, Me.TextBox3, Me.Label3, Me.TextBox4, Me.Label4, Me.TextBox5, Me.Label5, Me.TextBox6, Me.Label21, Me.TextBox9, Me.btnArticulo, Me.btnPrecio, Me.Label6, Me.TextBox7, Me.DataGridView1})
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 242)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(978, 200)
-        Me.GroupBox1.TabIndex = 0
-        Me.GroupBox1.Text = "Artículo"
-        Me.Label1.Location = New System.Drawing.Point(10, 18)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 18)
-        Me.Label1.Text = "Código"
-        Me.TextBox2.Location = New System.Drawing.Point(10, 36)
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(100, 20)
-        Me.TextBox2.TabIndex = 0
-        Me.Label2.Location = New System.Drawing.Point(120, 18)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(100, 18)
-        Me.Label2.Text = "Descripción"
-        Me.TextBox3.Location = New System.Drawing.Point(120, 36)
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(300, 20)
-        Me.TextBox3.TabIndex = 1
-        Me.Label3.Location = New System.Drawing.Point(430, 18)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(80, 18)
-        Me.Label3.Text = "Cantidad"
-        Me.TextBox4.Location = New System.Drawing.Point(430, 36)
-        Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(80, 20)
-        Me.TextBox4.TabIndex = 2
-        Me.Label4.Location = New System.Drawing.Point(520, 18)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(90, 18)
-        Me.Label4.Text = "Unitario"
-        Me.TextBox5.Location = New System.Drawing.Point(520, 36)
-        Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(90, 20)
-        Me.TextBox5.TabIndex = 3
-        Me.Label5.Location = New System.Drawing.Point(620, 18)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(90, 18)
-        Me.Label5.Text = "Total"
-        Me.TextBox6.Location = New System.Drawing.Point(620, 36)
-        Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New System.Drawing.Size(90, 20)
-        Me.TextBox6.TabIndex = 4
-        Me.Label21.Location = New System.Drawing.Point(720, 18)
-        Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(60, 18)
-        Me.Label21.Text = "% IVA"
-        Me.TextBox9.Location = New System.Drawing.Point(720, 36)
-        Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(60, 20)
-        Me.TextBox9.TabIndex = 5
-        Me.btnArticulo.Location = New System.Drawing.Point(790, 33)
-        Me.btnArticulo.Name = "btnArticulo"
-        Me.btnArticulo.Size = New System.Drawing.Size(85, 26)
-        Me.btnArticulo.TabIndex = 6
-        Me.btnArticulo.Text = "Agregar"
-        Me.btnPrecio.Location = New System.Drawing.Point(880, 33)
-        Me.btnPrecio.Name = "btnPrecio"
-        Me.btnPrecio.Size = New System.Drawing.Size(85, 26)
-        Me.btnPrecio.TabIndex = 7
-        Me.btnPrecio.Text = "Precio"
-        Me.Label6.Location = New System.Drawing.Point(10, 68)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(60, 18)
-        Me.Label6.Text = "Buscar:"
-        Me.TextBox7.Location = New System.Drawing.Point(70, 65)
-        Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(350, 20)
-        Me.TextBox7.TabIndex = 8
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 92)
-        Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(955, 100)
-        Me.DataGridView1.TabIndex = 9
-        Me.GroupBox4.Controls.AddRange({Me.Label33, Me.txtCosto, Me.Label32, Me.txtRecargo, Me.Label25, Me.txtNeto, Me.Label28, Me.txtIva, Me.Label29, Me.txtLista1, Me.Label30, Me.txtDescuento, Me.Label34, Me.txtContado, Me.Button5, Me.Button6})
-        Me.GroupBox4.Location = New System.Drawing.Point(300, 450)
-        Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(380, 230)
-        Me.GroupBox4.TabIndex = 40
-        Me.GroupBox4.Text = "Precio"
-        Me.Label33.Location = New System.Drawing.Point(15, 25)
-        Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(110, 20)
-        Me.Label33.Text = "Costo"
-        Me.txtCosto.Location = New System.Drawing.Point(130, 22)
-        Me.txtCosto.Name = "txtCosto"
-        Me.txtCosto.Size = New System.Drawing.Size(100, 20)
-        Me.txtCosto.TabIndex = 0
-        Me.Label32.Location = New System.Drawing.Point(15, 53)
-        Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(110, 20)
-        Me.Label32.Text = "Recargo %"
-        Me.txtRecargo.Location = New System.Drawing.Point(130, 50)
-        Me.txtRecargo.Name = "txtRecargo"
-        Me.txtRecargo.Size = New System.Drawing.Size(100, 20)
-        Me.txtRecargo.TabIndex = 1
-        Me.Label25.Location = New System.Drawing.Point(15, 81)
-        Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(110, 20)
-        Me.Label25.Text = "Neto"
-        Me.txtNeto.Location = New System.Drawing.Point(130, 78)
-        Me.txtNeto.Name = "txtNeto"
-        Me.txtNeto.Size = New System.Drawing.Size(100, 20)
-        Me.txtNeto.TabIndex = 2
-        Me.Label28.Location = New System.Drawing.Point(15, 109)
-        Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(110, 20)
-        Me.Label28.Text = "IVA %"
-        Me.txtIva.Location = New System.Drawing.Point(130, 106)
-        Me.txtIva.Name = "txtIva"
-        Me.txtIva.Size = New System.Drawing.Size(100, 20)
-        Me.txtIva.TabIndex = 3
-        Me.Label29.Location = New System.Drawing.Point(15, 137)
-        Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(110, 20)
-        Me.Label29.Text = "Lista 1"
-        Me.txtLista1.Location = New System.Drawing.Point(130, 134)
-        Me.txtLista1.Name = "txtLista1"
-        Me.txtLista1.Size = New System.Drawing.Size(100, 20)
-        Me.txtLista1.TabIndex = 4
-        Me.Label30.Location = New System.Drawing.Point(15, 165)
-        Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(110, 20)
-        Me.Label30.Text = "Descuento %"
-        Me.txtDescuento.Location = New System.Drawing.Point(130, 162)
-        Me.txtDescuento.Name = "txtDescuento"
-        Me.txtDescuento.Size = New System.Drawing.Size(100, 20)
-        Me.txtDescuento.TabIndex = 5
-        Me.Label34.Location = New System.Drawing.Point(15, 193)
-        Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(110, 20)
-        Me.Label34.Text = "Contado"
-        Me.txtContado.Location = New System.Drawing.Point(130, 190)
-        Me.txtContado.Name = "txtContado"
-        Me.txtContado.Size = New System.Drawing.Size(100, 20)
-        Me.txtContado.TabIndex = 6
-        Me.Button5.Location = New System.Drawing.Point(250, 150)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(110, 30)
-        Me.Button5.TabIndex = 7
-        Me.Button5.Text = "Guardar"
-        Me.Button6.Location = New System.Drawing.Point(250, 188)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(110, 30)
-        Me.Button6.TabIndex = 8
-        Me.Button6.Text = "Cancelar"
-        Me.DataGridView2.AllowUserToAddRows = False
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 447)
-        Me.DataGridView2.Name = "DataGridView2"
-        Me.DataGridView2.Size = New System.Drawing.Size(978, 300)
-        Me.DataGridView2.TabIndex = 1
-        Me.btnImprimir.Location = New System.Drawing.Point(12, 755)
-        Me.btnImprimir.Name = "btnImprimir"
-        Me.btnImprimir.Size = New System.Drawing.Size(110, 32)
-        Me.btnImprimir.TabIndex = 2
-        Me.btnImprimir.Text = "Imprimir"
-        Me.btnCancelar.Location = New System.Drawing.Point(130, 755)
-        Me.btnCancelar.Name = "btnCancelar"
-        Me.btnCancelar.Size = New System.Drawing.Size(110, 32)
-        Me.btnCancelar.TabIndex = 3
-        Me.btnCancelar.Text = "Cancelar"
-        Me.Label22.Location = New System.Drawing.Point(700, 761)
-        Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(60, 20)
-        Me.Label22.Text = "TOTAL:"
-        Me.lblTotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.lblTotal.Location = New System.Drawing.Point(770, 758)
-        Me.lblTotal.Name = "lblTotal"
-        Me.lblTotal.Size = New System.Drawing.Size(150, 24)
-        '
-        'Remitos
-        '
-        Me.ClientSize = New System.Drawing.Size(1000, 800)
-        Me.Controls.AddRange({Me.GroupBox4, Me.Label8, Me.txtRemito, Me.Label16, Me.txtFecha, Me.RadioContado, Me.RadioCtaCte, Me.txtVacio, Me.GroupBox8, Me.GroupBox2, Me.GroupBox1, Me.DataGridView2, Me.btnImprimir, Me.btnCancelar, Me.Label22, Me.lblTotal})
-        Me.KeyPreview = True
-        Me.Name = "Remitos"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-        Me.Text = "Remitos"
-        CType(Me.DataGridView5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupBox8.ResumeLayout(False)
-        Me.GroupBox2.ResumeLayout(False)
-        Me.GroupBox1.ResumeLayout(False)
-        Me.GroupBox4.ResumeLayout(False)
-        Me.ResumeLayout(False)
+    ''' <summary>
+    ''' Down moves focus forward in tab order and Up moves it back; the "+" in SendKeys stands for
+    ''' Shift.
+    ''' </summary>
+    Private Sub Remitos_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+        Select Case e.KeyCode
+            Case Keys.Down
+                e.Handled = True
+                SendKeys.Send("{TAB}")
+            Case Keys.Up
+                e.Handled = True
+                SendKeys.Send("+{TAB}")
+
+
+        End Select
+    End Sub
+
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Centres the form horizontally on Principal and keeps it 2 pixels from the top. For
+        ' example, 1200 and 900 wide give 150.
+        Location = New Point((Principal.Width - Me.Width) / 2, 2)
+        GroupBox2.Visible = False
+        GroupBox4.Visible = False
+        TextBox11.CharacterCasing = CharacterCasing.Upper
+        TextBox13.CharacterCasing = CharacterCasing.Upper
+        TextBox14.CharacterCasing = CharacterCasing.Upper
+        TextBox15.CharacterCasing = CharacterCasing.Upper
+        TextBox7.CharacterCasing = CharacterCasing.Upper
+        DataGridView1.DataSource = CargoArticulos(txtFecha.Text)
+        DataGridView3.DataSource = CargoCliente(TextBox10.Text)
+        DataGridView5.DataSource = CargarDolares(txtVacio.Text)
+        ' Assumes the rates grid has at least one row. Cells 0, 1 and 2 hold the official, blue
+        ' and other rate in that order. With format "0.00", 1234.5 is shown as 1234.50, using the
+        ' culture's decimal separator.
+        txtOficial.Text = Format(DataGridView5.Rows(0).Cells(0).Value, "0.00")
+        txtBlue.Text = Format(DataGridView5.Rows(0).Cells(1).Value, "0.00")
+        txtOtro.Text = Format(DataGridView5.Rows(0).Cells(2).Value, "0.00")
+
+        ' The fixed day/month/year format does not follow the machine's date settings.
+        txtFecha.Text = Date.Now.ToString("dd/MM/yyyy")
+
+        DataGridView2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10, FontStyle.Regular)
+        DataGridView2.RowHeadersWidth = 55
+
+        Dim Articulo As New DataGridViewTextBoxColumn()
+        Dim Descripcion As New DataGridViewTextBoxColumn()
+        Dim Cantidad As New DataGridViewTextBoxColumn()
+
+        Dim PrecioUnitario As New DataGridViewTextBoxColumn()
+        Dim imptotal As New DataGridViewTextBoxColumn()
+        Dim impiva As New DataGridViewTextBoxColumn()
+        Dim importeNeto As New DataGridViewTextBoxColumn()
+        Dim tasaiva As New DataGridViewTextBoxColumn()
+        Dim totalneto As New DataGridViewTextBoxColumn()
+        Dim itctotal As New DataGridViewTextBoxColumn()
+        Dim itcart As New DataGridViewTextBoxColumn()
+        Dim rubart As New DataGridViewTextBoxColumn()
+        Dim codbarr As New DataGridViewTextBoxColumn()
+
+        Articulo.Name = "Articulo"
+        DataGridView2.Columns.Add(Articulo)
+        Descripcion.Name = "Descripcion"
+        DataGridView2.Columns.Add(Descripcion)
+        Cantidad.Name = "Cantidad"
+        DataGridView2.Columns.Add(Cantidad)
+        PrecioUnitario.Name = "Unitario"
+        DataGridView2.Columns.Add(PrecioUnitario)
+        imptotal.Name = "Total"
+        DataGridView2.Columns.Add(imptotal)
+        impiva.Name = "iva"
+        DataGridView2.Columns.Add(impiva)
+        importeNeto.Name = "neto"
+        DataGridView2.Columns.Add(importeNeto)
+        tasaiva.Name = "tasaiva"
+        DataGridView2.Columns.Add(tasaiva)
+        totalneto.Name = "totalneto"
+        DataGridView2.Columns.Add(totalneto)
+        itctotal.Name = "itctotal"
+        DataGridView2.Columns.Add(itctotal)
+        itcart.Name = "itcart"
+        DataGridView2.Columns.Add(itcart)
+        rubart.Name = "rubart"
+        DataGridView2.Columns.Add(rubart)
+        codbarr.Name = "codbarr"
+        DataGridView2.Columns.Add(codbarr)
+
+        ' Widths are set by index, so they depend on the order of the Add calls above: 0 Articulo,
+        ' 1 Descripcion, 2 Cantidad, 3 Unitario, 4 Total. The remaining columns keep the default
+        ' width.
+        DataGridView2.Columns(0).Width = 83
+        DataGridView2.Columns(1).Width = 290
+        DataGridView2.Columns(2).Width = 120
+        DataGridView2.Columns(3).Width = 120
+        DataGridView2.Columns(4).Width = 120
+        ' The saves read rows 0 to 14: the note's 15 lines.
+        DataGridView2.Rows.Add(15)
+
+        BlanquearArt()
+        BlanquearIvas()
+        CargoIVA()
+        CargoUltimoIDRem()
+
+        TextBox2.Select()
+        TextBox9.Text = 0
+
+
     End Sub
 
     ''' <summary>
-    ''' WithEvents lets handlers attach through Handles clauses, so renaming or retyping a control
-    ''' here also breaks every handler that names it.
+    ''' Returns no value; the proposed number reaches the screen only through txtRemito.
     ''' </summary>
-    Friend WithEvents txtFecha As TextBox
-    Friend WithEvents Label8 As Label
-    Friend WithEvents btnCerrar As Button
-    Friend WithEvents Text13 As TextBox
-    Friend WithEvents Text15 As TextBox
-    Friend WithEvents Text10 As TextBox
-    Friend WithEvents Text11 As TextBox
-    Friend WithEvents Label16 As Label
-    Friend WithEvents Label17 As Label
-    Friend WithEvents Label20 As Label
-    Friend WithEvents text12 As TextBox
-    Friend WithEvents text17 As TextBox
-    Friend WithEvents lblTotal As Label
-    Friend WithEvents Label22 As Label
-    Friend WithEvents Label23 As Label
-    Friend WithEvents Label24 As Label
-    Friend WithEvents TextBox17 As TextBox
-    Friend WithEvents btnRemito As Button
-    Friend WithEvents TextBox19 As TextBox
-    Friend WithEvents TextBox21 As TextBox
-    Friend WithEvents txtRemito As TextBox
-    Friend WithEvents btnBuscaRem As Button
-    Friend WithEvents Label31 As Label
-    Friend WithEvents btnReimprimir As Button
-    Friend WithEvents btnActualizar As Button
-    Friend WithEvents lblTipoComp As Label
-    Friend WithEvents DateTimePicker1 As DateTimePicker
-    Friend WithEvents GroupBox2 As GroupBox
-    Friend WithEvents btnAgregarCliente As Button
-    Friend WithEvents Label15 As Label
-    Friend WithEvents ComboBox1 As ComboBox
-    Friend WithEvents Button2 As Button
-    Friend WithEvents Label9 As Label
-    Friend WithEvents Label10 As Label
-    Friend WithEvents Label11 As Label
-    Friend WithEvents Label12 As Label
-    Friend WithEvents Label13 As Label
-    Friend WithEvents Label14 As Label
-    Friend WithEvents TextBox15 As TextBox
-    Friend WithEvents TextBox14 As TextBox
-    Friend WithEvents TextBox10 As TextBox
-    Friend WithEvents TextBox11 As TextBox
-    Friend WithEvents TextBox12 As TextBox
-    Friend WithEvents TextBox13 As TextBox
-    Friend WithEvents DataGridView3 As DataGridView
-    Friend WithEvents DataGridView2 As DataGridView
-    Friend WithEvents GroupBox1 As GroupBox
-    Friend WithEvents Label21 As Label
-    Friend WithEvents TextBox16 As TextBox
-    Friend WithEvents Label18 As Label
-    Friend WithEvents Label19 As Label
-    Friend WithEvents TextBox20 As TextBox
-    Friend WithEvents TextBox18 As TextBox
-    Friend WithEvents TextBox9 As TextBox
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Label6 As Label
-    Friend WithEvents Label5 As Label
-    Friend WithEvents Label4 As Label
-    Friend WithEvents Label3 As Label
-    Friend WithEvents Label2 As Label
-    Friend WithEvents Label1 As Label
-    Friend WithEvents TextBox7 As TextBox
-    Friend WithEvents TextBox6 As TextBox
-    Friend WithEvents TextBox5 As TextBox
-    Friend WithEvents TextBox4 As TextBox
-    Friend WithEvents TextBox3 As TextBox
-    Friend WithEvents TextBox2 As TextBox
-    Friend WithEvents DataGridView1 As DataGridView
-    Friend WithEvents TextBox22 As TextBox
-    Friend WithEvents GroupBox4 As GroupBox
-    Friend WithEvents Label33 As Label
-    Friend WithEvents txtCosto As TextBox
-    Friend WithEvents Label32 As Label
-    Friend WithEvents txtIva As TextBox
-    Friend WithEvents Button5 As Button
-    Friend WithEvents Button6 As Button
-    Friend WithEvents txtContado As TextBox
-    Friend WithEvents Label25 As Label
-    Friend WithEvents txtDescuento As TextBox
-    Friend WithEvents Label28 As Label
-    Friend WithEvents Label29 As Label
-    Friend WithEvents txtLista1 As TextBox
-    Friend WithEvents Label30 As Label
-    Friend WithEvents txtRecargo As TextBox
-    Friend WithEvents txtNeto As TextBox
-    Friend WithEvents Label34 As Label
-    Friend WithEvents txtVacio As TextBox
-    Friend WithEvents GroupBox8 As GroupBox
-    Friend WithEvents lblOtro As Label
-    Friend WithEvents txtOtro As TextBox
-    Friend WithEvents lblBlue As Label
-    Friend WithEvents txtBlue As TextBox
-    Friend WithEvents btnConvertDolar As Button
-    Friend WithEvents btnWWW As Button
-    Friend WithEvents btnActuDolar As Button
-    Friend WithEvents lblOficial As Label
-    Friend WithEvents txtOficial As TextBox
-    Friend WithEvents DataGridView5 As DataGridView
-    Friend WithEvents txtTipoDolar As TextBox
-    Friend WithEvents btnArticulo As Button
-    Friend WithEvents btnPrecio As Button
-    Friend WithEvents btnImprimir As Button
-    Friend WithEvents btnCancelar As Button
-    Friend WithEvents RadioCtaCte As RadioButton
-    Friend WithEvents RadioContado As RadioButton
+    Public Function CargoUltimoIDRem()
+        Dim UltimoID As String = ""
+        Dim StrQueryUltID As String = ""
+        StrQueryUltID = "SELECT MAX(ID)FROM remitos"
+        ' The connection is opened only for this query and closed after the reader, even when the
+        ' query fails.
+        conexrem.Open()
+        Try
+            Dim cmdOtbId As New OleDbCommand(StrQueryUltID, conexrem)
+            Dim myReader As OleDbDataReader = Nothing
+            myReader = cmdOtbId.ExecuteReader
+            If myReader.Read Then
+                If myReader.Item(0).ToString <> "" Then
+                    ' MAX returns NULL on an empty table, which reads back as an empty string, so
+                    ' numbering starts at 1. Otherwise the text and the number are added as numbers,
+                    ' so 41 becomes 42.
+                    UltimoID = myReader.Item(0).ToString + 1
+                Else
+                    UltimoID = 1
+                End If
+            End If
+            myReader.Close()
+        Finally
+            conexrem.Close()
+        End Try
+        ' Pads to eight digits, so 42 is shown as 00000042. Longer numbers are not cut. If no row
+        ' were read, UltimoID stays empty and eight zeros are shown.
+        txtRemito.Text = UltimoID.PadLeft(8, "0")
+    End Function
 
-    Private l As LoginClass
 
     ''' <summary>
-    ''' Per-line amounts use Double, which is binary floating point, so 0.1 + 0.2 gives
-    ''' 0.30000000000000004; round before comparing, printing or storing money values.
+    ''' Clears the article entry.
     ''' </summary>
-    Dim cantidad As Double
-    Dim unitarioconiva As Double
-    Dim precioconiva As Double
-    Dim iva As Double
-    Dim unitariosiniva As Double
-    Dim preciosiniva As Double
-    Dim ivaunitario As Double
+    Function BlanquearArt()
+        For Each campo In {TextBox2, TextBox3, TextBox4, TextBox5, TextBox6}
+            campo.Text = ""
+        Next
+    End Function
 
     ''' <summary>
-    ''' Running totals are fields rather than locals, so they carry over between event handlers and
-    ''' between notes until code sets them back to zero.
+    ''' Sets the note's running totals back to zero.
     ''' </summary>
-    Dim totalconiva As Double
-    Dim totalsiniva As Double
-    Dim ivatotal As Double
-    Dim itc As Double
-    Dim itcart As Double
-    Dim itctotal As Double
+    Function BlanquearIvas()
+        totalconiva = 0
+        totalsiniva = 0
+        ivatotal = 0
+        itc = 0
+        itcart = 0
+        itctotal = 0
+        iva10 = 0
+        iva10tot = 0
+        neto10 = 0
+        iva21 = 0
+        iva21tot = 0
+        neto21 = 0
+        BaseImp105 = 0
+        Importe105 = 0
+        BaseImp21 = 0
+        Importe21 = 0
+        lblTotal.Text = Format(totalconiva, "0.00")
+    End Function
 
     ''' <summary>
-    ''' Like every Double field, these start at 0 when the form is created, so a rate with no lines
-    ''' adds nothing to the totals.
+    ''' The IVA conditions of a client.
     ''' </summary>
-    Dim iva10 As Double
-    Dim iva10tot As Double
-    Dim neto10 As Double
-    Dim iva21 As Double
-    Dim iva21tot As Double
-    Dim neto21 As Double
+    Function CargoIVA()
+        ComboBox1.Items.AddRange({"RESPONSABLE INSCRIPTO", "MONOTRIBUTO", "EXENTO", "CONSUMIDOR FINAL"})
+    End Function
 
     ''' <summary>
-    ''' These are separate fields from the iva10/iva21 group above, so setting one group leaves the
-    ''' other unchanged.
+    ''' The article whose codigo is in TextBox2, or Nothing once told that there is none.
     ''' </summary>
-    Dim BaseImp105 As Double
-    Dim Importe105 As Double
-    Dim BaseImp21 As Double
-    Dim Importe21 As Double
+    Function BuscoArticulo() As DataRow
+        Dim dt = Cargar(conexart, "SELECT * FROM articulos WHERE codigo = @codigo", TextBox2.Text)
+        If dt.Rows.Count = 0 Then
+            MsgBox("EL ARTICULO " & TextBox2.Text & " NO EXISTE", vbExclamation, "ARTICULO")
+            Return Nothing
+        End If
+        Return dt.Rows(0)
+    End Function
+
+    Private Sub TextBoxArt_Enter(sender As Object, e As EventArgs) Handles TextBox2.Enter, TextBox3.Enter, TextBox4.Enter, TextBox5.Enter, TextBox6.Enter, TextBox7.Enter
+        sender.BackColor = Color.PaleGreen
+    End Sub
+
+    Private Sub TextBoxArt_Leave(sender As Object, e As EventArgs) Handles TextBox2.Leave, TextBox3.Leave, TextBox4.Leave, TextBox5.Leave, TextBox6.Leave, TextBox7.Leave
+        sender.BackColor = Color.White
+    End Sub
+
+    Private Sub TextBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox2.KeyDown
+        If e.KeyCode <> Keys.Enter Then Return
+        Dim articulo = BuscoArticulo()
+        If articulo Is Nothing Then Return
+        TextBox3.Text = articulo("descripcion").ToString
+        TextBox5.Text = Format(articulo("contado"), "0.00")
+        TextBox9.Text = articulo("iva").ToString
+        TextBox3.Select()
+    End Sub
+
+    Private Sub TextBoxLinea_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox3.KeyDown, TextBox4.KeyDown, TextBox5.KeyDown
+        If e.KeyCode <> Keys.Enter Then Return
+        If IsNumeric(TextBox4.Text) AndAlso IsNumeric(TextBox5.Text) Then TextBox6.Text = Format(TextBox4.Text * TextBox5.Text, "0.00")
+        SelectNextControl(sender, True, True, True, True)
+    End Sub
+
+    Private Sub TextBox7_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox7.KeyDown
+        If e.KeyCode = Keys.Enter Then DataGridView1.DataSource = CargoArticulos(TextBox7.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The entered article becomes the next free line: the unit price holds the IVA of the
+    ''' article's rate (TextBox9), so neto and iva are taken out of it.
+    ''' </summary>
+    Private Sub btnArticulo_Click(sender As Object, e As EventArgs) Handles btnArticulo.Click
+        If Not IsNumeric(TextBox4.Text) OrElse Not IsNumeric(TextBox5.Text) Then Return
+        Dim fila = DataGridView2.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) r.Cells(0).Value & "" = "")
+        If fila Is Nothing Then
+            MsgBox("EL REMITO NO ADMITE MAS RENGLONES", vbExclamation, "REMITO")
+            Return
+        End If
+        cantidad = TextBox4.Text
+        unitarioconiva = TextBox5.Text
+        iva = TextBox9.Text
+        precioconiva = Math.Round(cantidad * unitarioconiva, 2)
+        unitariosiniva = Math.Round(unitarioconiva / (1 + iva / 100), 2)
+        preciosiniva = Math.Round(precioconiva / (1 + iva / 100), 2)
+        fila.SetValues(TextBox2.Text, TextBox3.Text, cantidad, unitarioconiva, precioconiva, Math.Round(precioconiva - preciosiniva, 2), unitariosiniva, iva, preciosiniva, itctotal, itcart, "", "")
+        totalconiva += precioconiva
+        totalsiniva += preciosiniva
+        ivatotal += precioconiva - preciosiniva
+        lblTotal.Text = Format(totalconiva, "0.00")
+        BlanquearArt()
+        TextBox2.Select()
+    End Sub
+
+    ''' <summary>
+    ''' The price boxes, each named txt and its column of articulos.
+    ''' </summary>
+    Private ReadOnly Property Precios As TextBox()
+        Get
+            Return {txtCosto, txtRecargo, txtNeto, txtIva, txtLista1, txtDescuento, txtContado}
+        End Get
+    End Property
+
+    Private Sub btnPrecio_Click(sender As Object, e As EventArgs) Handles btnPrecio.Click
+        Dim articulo = BuscoArticulo()
+        If articulo Is Nothing Then Return
+        TextBox3.Text = articulo("descripcion").ToString
+        For Each precio In Precios
+            precio.Text = articulo(precio.Name.Substring(3)).ToString
+        Next
+        GroupBox4.Visible = True
+        txtCosto.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Costo plus recargo gives neto; plus the IVA gives lista1; less descuento gives contado.
+    ''' </summary>
+    Private Sub Precio_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCosto.KeyDown, txtRecargo.KeyDown, txtNeto.KeyDown, txtDescuento.KeyDown
+        If e.KeyCode <> Keys.Enter Then Return
+        If sender IsNot txtNeto Then txtNeto.Text = Format(txtCosto.Text * (1 + txtRecargo.Text / 100), "0.00")
+        txtLista1.Text = Format(txtNeto.Text * (1 + txtIva.Text / 100), "0.00")
+        txtContado.Text = Format(txtLista1.Text * (1 - txtDescuento.Text / 100), "0.00")
+        SelectNextControl(sender, True, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the prices: stored for the article, and its price taken into the entry.
+    ''' </summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Try
+            conexart.Open()
+            Dim cmd As New OleDbCommand("UPDATE articulos SET costo = @costo, recargo = @recargo, neto = @neto, iva = @iva, lista1 = @lista1, descuento = @descuento, contado = @contado WHERE codigo = @codigo", conexart)
+            For Each precio In Precios
+                cmd.Parameters.AddWithValue("@" & precio.Name.Substring(3), precio.Text)
+            Next
+            cmd.Parameters.AddWithValue("@codigo", TextBox2.Text)
+            cmd.ExecuteNonQuery()
+            conexart.Close()
+        Catch ex As Exception
+            conexart.Close()
+            MsgBox("NO SE PUDO GUARDAR EL PRECIO DEL ARTICULO")
+            Return
+        End Try
+        TextBox5.Text = txtContado.Text
+        TextBox9.Text = txtIva.Text
+        GroupBox4.Visible = False
+        TextBox4.Select()
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        GroupBox4.Visible = False
+    End Sub
+
+    Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
+        DataGridView2.Rows.Clear()
+        DataGridView2.Rows.Add(15)
+        BlanquearArt()
+        BlanquearIvas()
+    End Sub
+
+    Private Sub RadioCtaCte_CheckedChanged(sender As Object, e As EventArgs) Handles RadioCtaCte.CheckedChanged
+        GroupBox2.Visible = RadioCtaCte.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Saves the note, cash (once its payment split is accepted) or on account, prints it and
+    ''' starts the next one.
+    ''' </summary>
+    Private Sub btnImprimir_Click(sender As Object, e As EventArgs) Handles btnImprimir.Click
+        If RadioContado.Checked Then
+            My.Forms.CajaDiaria.lblImporte.Text = lblTotal.Text
+            If My.Forms.CajaDiaria.ShowDialog() <> DialogResult.OK Then Return
+            GuardarRemitoCdo()
+            GuardarRemitoCdoArticulos()
+            GuardarHistorialCdo()
+            GuardarStockArticuloResta()
+            GuardarCajaDiaria()
+        Else
+            GuardarRemitoCC()
+            GuardarRemitoCCArticulos()
+            GuardarHistorialCC()
+            GuardarStockArticuloResta()
+        End If
+        Impreso.Print()
+        btnCancelar_Click(sender, e)
+        CargoUltimoIDRem()
+    End Sub
+
+    Private WithEvents Impreso As New PrintDocument
+
+    ''' <summary>
+    ''' The printed note: its number, date, client, lines and total.
+    ''' </summary>
+    Private Sub Impreso_PrintPage(sender As Object, e As PrintPageEventArgs) Handles Impreso.PrintPage
+        Dim lineas As New List(Of String) From {"REMITO " & txtRemito.Text & "   FECHA " & txtFecha.Text, "CLIENTE " & TextBox10.Text & " " & TextBox11.Text, ""}
+        For fila = 0 To 14
+            If DataGridView2.Rows(fila).Cells(0).Value <> "" Then
+                With DataGridView2.Rows(fila)
+                    lineas.Add(String.Format("{0,-8} {1,-28} {2,6} {3,10:0.00} {4,10:0.00}", .Cells(0).Value, .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value))
+                End With
+            End If
+        Next
+        lineas.Add("")
+        lineas.Add("TOTAL " & lblTotal.Text)
+        Dim fuente As New Font(FontFamily.GenericMonospace, 9)
+        For i = 0 To lineas.Count - 1
+            e.Graphics.DrawString(lineas(i), fuente, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + i * 18)
+        Next
+    End Sub
+
+    Private Sub btnActuDolar_Click(sender As Object, e As EventArgs) Handles btnActuDolar.Click
+        ActualizarDolares(conexopc, txtOficial, txtBlue, txtOtro)
+    End Sub
+
+    ' Each rate box carries its type in Tag.
+    Private Sub txtDolar_Click(sender As Object, e As EventArgs) Handles txtOficial.Click, txtBlue.Click, txtOtro.Click
+        txtTipoDolar.Text = sender.Tag
+    End Sub
+
+    Private Sub txtTipoDolar_TextChanged(sender As Object, e As EventArgs) Handles txtTipoDolar.TextChanged
+        PintoTipoDolar(txtTipoDolar, txtOficial, txtBlue, txtOtro)
+    End Sub
+
+    Private Sub btnWWW_Click(sender As Object, e As EventArgs) Handles btnWWW.Click
+        Try
+            Process.Start("https://dolarhoy.com")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono on Linux opens no web address itself: the desktop's opener does.
+            Process.Start("xdg-open", "https://dolarhoy.com")
+        End Try
+    End Sub
 
 End Class
