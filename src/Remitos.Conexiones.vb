@@ -1,7 +1,4 @@
-Imports Newtonsoft.Json
 Imports System.Data.OleDb
-Imports System.Drawing.Printing
-Imports System.Math
 
 Partial Public Class Remitos
     Inherits System.Windows.Forms.Form

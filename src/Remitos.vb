@@ -1,12 +1,7 @@
 Imports System.Data.OleDb
-Imports System.Data.SqlClient
-Imports System.Drawing.Printing.PrintDocument
 Imports System.Drawing.Printing
 Imports System.Drawing
 Imports Microsoft.VisualBasic
-Imports Microsoft.ReportingServices
-Imports System.Data.Odbc
-Imports MelmeTix.Conexiones
 Imports MelmeTix.Remitos_Get
 
 Partial Public Class Remitos

@@ -1,8 +1,4 @@
 Imports System.Data.OleDb
-Imports Newtonsoft.Json
-Imports System.Math
-
-Imports System.EventArgs
 Public Class Usuarios
 
     Dim conexopc As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\Servidor\Ralnenex.Net\Bases\Opcion.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
