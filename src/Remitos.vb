@@ -26,7 +26,7 @@ Partial Public Class Remitos
     End Sub
 
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Remitos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Centres the form horizontally on Principal and keeps it 2 pixels from the top. For
         ' example, 1200 and 900 wide give 150.
         Location = New Point((Principal.Width - Me.Width) / 2, 2)

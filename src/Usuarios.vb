@@ -14,7 +14,7 @@ Public Class Usuarios
     Dim UsuarioNuevo As Boolean
     Dim IdUser As Integer
 
-    Private Sub Usiarios_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Usuarios_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         DataGridView2.DataSource = CargoUsuarios("")
         With (DataGridView2)
@@ -149,8 +149,7 @@ Public Class Usuarios
         Try
             conexopc.Open()
             Dim cmdDEL As New OleDbCommand("delete from usuarios where usuario = @usuario", conexopc)
-            'SI NO CONCUERDA REVISAR EL NOMBRE DEL  CAMPO
-            cmdDEL.Parameters.AddWithValue("@cod_art", txtUsuario.Text)
+            cmdDEL.Parameters.AddWithValue("@usuario", txtUsuario.Text)
             cmdDEL.ExecuteNonQuery()
             conexopc.Close()
 
