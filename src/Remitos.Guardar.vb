@@ -15,9 +15,9 @@ Partial Public Class Remitos
             cmdrem.Parameters.AddWithValue("@razonsoc", Me.TextBox11.Text)
             cmdrem.Parameters.AddWithValue("@cuit", Me.TextBox12.Text)
             cmdrem.Parameters.AddWithValue("@tipoiva", Me.ComboBox1.Text)
-            cmdrem.Parameters.AddWithValue("@domicilio", Me.TextBox13.Text.ToString)
-            cmdrem.Parameters.AddWithValue("@cuidad", Me.TextBox14.Text.ToString)
-            cmdrem.Parameters.AddWithValue("@provincia", Me.TextBox15.Text.ToString)
+            cmdrem.Parameters.AddWithValue("@domicilio", Me.TextBox13.Text)
+            cmdrem.Parameters.AddWithValue("@cuidad", Me.TextBox14.Text)
+            cmdrem.Parameters.AddWithValue("@provincia", Me.TextBox15.Text)
             ' Only this tipocomp value and the error message differ from GuardarRemitoCC.
             cmdrem.Parameters.AddWithValue("@tipocomp", "RemitoCdo")
             cmdrem.Parameters.AddWithValue("@estado", "Emitido")
@@ -43,8 +43,7 @@ Partial Public Class Remitos
             cmdrem.Parameters.AddWithValue("@tributos", 0)
             cmdrem.Parameters.AddWithValue("@usuario", classVariables.Usuario)
             cmdrem.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-            Dim IdInsertado1 As Integer
-            IdInsertado1 = CInt(cmdrem.ExecuteScalar())
+            cmdrem.ExecuteNonQuery()
             conexrem.Close()
         Catch ex As Exception
             ' Close is also called here, so a failure after Open does not leave the connection
@@ -64,9 +63,9 @@ Partial Public Class Remitos
             cmdrem.Parameters.AddWithValue("@razonsoc", Me.TextBox11.Text)
             cmdrem.Parameters.AddWithValue("@cuit", Me.TextBox12.Text)
             cmdrem.Parameters.AddWithValue("@tipoiva", Me.ComboBox1.Text)
-            cmdrem.Parameters.AddWithValue("@domicilio", Me.TextBox13.Text.ToString)
-            cmdrem.Parameters.AddWithValue("@cuidad", Me.TextBox14.Text.ToString)
-            cmdrem.Parameters.AddWithValue("@provincia", Me.TextBox15.Text.ToString)
+            cmdrem.Parameters.AddWithValue("@domicilio", Me.TextBox13.Text)
+            cmdrem.Parameters.AddWithValue("@cuidad", Me.TextBox14.Text)
+            cmdrem.Parameters.AddWithValue("@provincia", Me.TextBox15.Text)
             ' Only this tipocomp value and the error message differ from GuardarRemitoCdo.
             cmdrem.Parameters.AddWithValue("@tipocomp", "RemitoCC")
             cmdrem.Parameters.AddWithValue("@estado", "Emitido")
@@ -83,8 +82,7 @@ Partial Public Class Remitos
             cmdrem.Parameters.AddWithValue("@tributos", 0)
             cmdrem.Parameters.AddWithValue("@usuario", classVariables.Usuario)
             cmdrem.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-            Dim IdInsertado1 As Integer
-            IdInsertado1 = CInt(cmdrem.ExecuteScalar())
+            cmdrem.ExecuteNonQuery()
             conexrem.Close()
         Catch ex As Exception
             conexrem.Close()
@@ -125,8 +123,7 @@ Partial Public Class Remitos
                     cmdrem11.Parameters.AddWithValue("@usuario", classVariables.Usuario)
                     cmdrem11.Parameters.AddWithValue("@jornada", classVariables.Jornada)
                     cmdrem11.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
-                    Dim IdInsertado10 As Integer
-                    IdInsertado10 = CInt(cmdrem11.ExecuteScalar())
+                    cmdrem11.ExecuteNonQuery()
                 Finally
                     conexrem.Close()
                 End Try
@@ -165,8 +162,7 @@ Partial Public Class Remitos
                     cmdrem11.Parameters.AddWithValue("@usuario", classVariables.Usuario)
                     cmdrem11.Parameters.AddWithValue("@jornada", classVariables.Jornada)
                     cmdrem11.Parameters.AddWithValue("@codcli", Me.TextBox10.Text)
-                    Dim IdInsertado11 As Integer
-                    IdInsertado11 = CInt(cmdrem11.ExecuteScalar())
+                    cmdrem11.ExecuteNonQuery()
                 Finally
                     conexrem.Close()
                 End Try
@@ -207,8 +203,7 @@ Partial Public Class Remitos
                     End If
                     cmdhis.Parameters.AddWithValue("@usuario", classVariables.Usuario)
                     cmdhis.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-                    Dim IdInsertado34 As Integer
-                    IdInsertado34 = CInt(cmdhis.ExecuteScalar())
+                    cmdhis.ExecuteNonQuery()
                 Finally
                     conexhis.Close()
                 End Try
@@ -245,8 +240,7 @@ Partial Public Class Remitos
                     End If
                     cmdhis.Parameters.AddWithValue("@usuario", classVariables.Usuario)
                     cmdhis.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-                    Dim IdInsertado34 As Integer
-                    IdInsertado34 = CInt(cmdhis.ExecuteScalar())
+                    cmdhis.ExecuteNonQuery()
                 Finally
                     conexhis.Close()
                 End Try
@@ -309,8 +303,7 @@ Partial Public Class Remitos
             cmdcaja.Parameters.AddWithValue("@otros", My.Forms.CajaDiaria.txtOtros.Text)
             cmdcaja.Parameters.AddWithValue("@usuario", classVariables.Usuario)
             cmdcaja.Parameters.AddWithValue("@jornada", classVariables.Jornada)
-            Dim IdInsertado4 As Integer
-            IdInsertado4 = CInt(cmdcaja.ExecuteScalar())
+            cmdcaja.ExecuteNonQuery()
             conexcaj.Close()
         Catch ex As Exception
             conexcaj.Close()

@@ -27,7 +27,6 @@ Public Class formListaCtaCteRem
         Dialog.Title = "Exportar Reporte"
         Dialog.Filter = "Adobe Acrobat (*.pdf)|*.pdf"
         Dialog.FilterIndex = 1
-        Dim FechaVencim As Date = System.DateTime.Now.ToString()
         Dialog.FileName = "Cuota Pdf"
         If Dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Dim bytes As Byte()

@@ -65,10 +65,6 @@ Namespace Global.System.Data.OleDb
             Return Preparar().ExecuteNonQuery()
         End Function
 
-        Public Function ExecuteScalar() As Object
-            Return Preparar().ExecuteScalar()
-        End Function
-
         Public Function ExecuteReader() As OleDbDataReader
             Return New OleDbDataReader(Preparar().ExecuteReader())
         End Function
